@@ -10,7 +10,7 @@ Partial Public Class About
     ''' </summary>
     <STAThread()> Public Shared Sub Main()
         Application.EnableVisualStyles()
-        Application.Run(New About)
+        Call New About().ShowDialog()
     End Sub
 
     Private Sub About_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
